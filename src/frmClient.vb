@@ -229,6 +229,7 @@ Public Class frmClient
         End If
 
         If FlgStartCiclo Then
+            FlgStartCiclo = False
             Call StopCiclo()
         End If
 
@@ -547,6 +548,7 @@ Exit3:
         Dim srOK, srNO As StreamReader
         Dim fileOK, fileNO As String
         Dim LineOK, LineNO As String
+        Dim FlgDiverso As Boolean = False
         srOK = Nothing
         srNO = Nothing
         fileOK = "C:\Tmp\OK.c"
@@ -575,10 +577,10 @@ Exit3:
                 LineOK = srOK.ReadLine
                 LineNO = srNO.ReadLine
                 intNumLines += 1
-                If Not LineOK = LineNO Then MessageBox.Show("DIFFERENT ROW : " & vbNewLine & "Row = " & intNumLines.ToString & vbNewLine & "File 1 = " & LineOK & vbNewLine & "File 2 = " & LineNO, "DIFFERENT FILES", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                If Not LineOK = LineNO Then FlgDiverso = True : MessageBox.Show("DIFFERENT ROW : " & vbNewLine & "Row = " & intNumLines.ToString & vbNewLine & "File 1 = " & LineOK & vbNewLine & "File 2 = " & LineNO, "DIFFERENT FILES", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End While
 
-            MessageBox.Show("FILES ARE EQUAL !!", "IDENTICAL FILE", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If Not FlgDiverso Then MessageBox.Show("FILES ARE EQUAL !!", "IDENTICAL FILE", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
