@@ -52,18 +52,23 @@ Public MustInherit Class Aiuto
         l.Stop()
     End Function
 
+    ''' <summary>Points the form at 127.0.0.1 and the port, and presses Connect.</summary>
+    Protected Sub Connetti(frm As frmClient, porta As Integer)
+        frm.txtIpAddr1.Text = "127"
+        frm.txtIpAddr2.Text = "0"
+        frm.txtIpAddr3.Text = "0"
+        frm.txtIpAddr4.Text = "1"
+        frm.txtPort.Text = porta.ToString
+        frm.btnConnetti.PerformClick()
+    End Sub
+
     ''' <summary>Connects the form to a listener on 127.0.0.1 and returns the accepted peer.</summary>
     Protected Function Connetti(frm As frmClient) As NetworkStream
         If Listener Is Nothing Then
             Listener = New TcpListener(IPAddress.Loopback, 0)
             Listener.Start()
         End If
-        frm.txtIpAddr1.Text = "127"
-        frm.txtIpAddr2.Text = "0"
-        frm.txtIpAddr3.Text = "0"
-        frm.txtIpAddr4.Text = "1"
-        frm.txtPort.Text = CType(Listener.LocalEndpoint, IPEndPoint).Port.ToString
-        frm.btnConnetti.PerformClick()
+        Connetti(frm, CType(Listener.LocalEndpoint, IPEndPoint).Port)
         Dim peer As NetworkStream = Listener.AcceptTcpClient().GetStream()
         peer.ReadTimeout = 5000
         Return peer

@@ -58,12 +58,7 @@ Public Class ClientTests
     <Fact>
     Public Sub ConnectWhereNothingListensFails()
         Dim frm = Apri(Of frmClient)()
-        frm.txtIpAddr1.Text = "127"
-        frm.txtIpAddr2.Text = "0"
-        frm.txtIpAddr3.Text = "0"
-        frm.txtIpAddr4.Text = "1"
-        frm.txtPort.Text = PortaLibera().ToString
-        frm.btnConnetti.PerformClick()
+        Connetti(frm, PortaLibera())
         Assert.Contains("Error", Titoli)
         Assert.True(frm.btnConnetti.Enabled)
         Assert.False(frm.btnSend.Enabled)
