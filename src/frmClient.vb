@@ -197,7 +197,7 @@ Public Class frmClient
 
         End Try
 
-        ' A failed Connect leaves Client unconnected, so the buttons stay as they were.
+        ' A failed Connect closes and clears Client, so the buttons stay as they were.
         If Client.Connected Then
             lblRisposta.Text = String.Empty
             NetStream = Client.GetStream
@@ -211,6 +211,9 @@ Public Class frmClient
             btnCiclo.Enabled = True
             MsgBox("You are Connected!", MsgBoxStyle.Information, "Info")
 
+        Else
+            Client.Close()
+            Client = Nothing
         End If
 
     End Sub
@@ -223,10 +226,12 @@ Public Class frmClient
 
     Private Sub Disconnetti()
 
-        If Not Client Is Nothing Then
-            Client.Close()
-            Client = Nothing
-        End If
+        SyncLock Me
+            If Not Client Is Nothing Then
+                Client.Close()
+                Client = Nothing
+            End If
+        End SyncLock
 
         If FlgStartCiclo Then
             FlgStartCiclo = False
@@ -251,13 +256,13 @@ Public Class frmClient
         Dim Checksum As Integer
 
         ' CalcolaCheck returns the byte sum modulo 256 as hex, and this takes its complement to
-        ' 256. For "AB" the sum is 65+66=131, which gives "83", and 256-131=125 is sent as "7D". A
-        ' sum of 0 modulo 256 gives Hex(256) = "100", which is three digits.
-        Checksum = 256 - Convert.ToInt32(CalcolaCheck(LineCheck), HEXA)
+        ' 256, as two hex digits. For "AB" the sum is 65+66=131, which gives "83", and 256-131=125
+        ' is sent as "7D". A sum of 0 modulo 256 is sent as "00".
+        Checksum = (256 - Convert.ToInt32(CalcolaCheck(LineCheck), HEXA)) Mod 256
 
-        lblCmd.Text = Chr(STX) & LineCheck & Hex(Checksum) & Chr(ETX)
+        lblCmd.Text = Chr(STX) & LineCheck & Hex(Checksum).PadLeft(2, "0") & Chr(ETX)
 
-        Dim sendBytes As [Byte]() = Encoding.UTF8.GetBytes(Chr(STX) & LineCheck & Hex(Checksum) & Chr(ETX))
+        Dim sendBytes As [Byte]() = Encoding.UTF8.GetBytes(Chr(STX) & LineCheck & Hex(Checksum).PadLeft(2, "0") & Chr(ETX))
 
         lblRisposta.Text = String.Empty
         If Not Client Is Nothing Then
@@ -285,7 +290,7 @@ Public Class frmClient
             Dim buffer(Client.Available - 1) As Byte
             NetStream.Read(buffer, 0, buffer.Length)
 
-            Dim dataRx As String = Encoding.UTF7.GetString(buffer)
+            Dim dataRx As String = Encoding.UTF8.GetString(buffer)
             lblRisposta.Text += dataRx
             If lblRisposta.Text.Length > 0 Then
                 lblFirstChar.Text = Asc(lblRisposta.Text.Substring(0, 1)).ToString
@@ -437,10 +442,12 @@ Exit3:
             MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
 
-            If Not Client Is Nothing Then
-                Client.Close()
-                Client = Nothing
-            End If
+            SyncLock Me
+                If Not Client Is Nothing Then
+                    Client.Close()
+                    Client = Nothing
+                End If
+            End SyncLock
 
         End Try
 
@@ -452,13 +459,15 @@ Exit3:
         If FlgTimeRisp Then
             txtTimeRisp.Text = TimeRisp.ToString
             ' The length check guards Substring(1, 4). That substring skips the first character
-            ' and parses four hex digits, so "0400" shows 1024.
+            ' and parses four hex digits, so "0400" shows 1024. A reply that is not hex there
+            ' leaves the value shown.
+            Dim ValoreTest As Integer
             If Risposta.Length >= 5 Then
 
                 If txtDataCiclo.Text = "99999" Then
                     lblTestVal.Text = Asc(Risposta.Substring(0, 1)).ToString
-                Else
-                    lblTestVal.Text = Convert.ToInt32(Risposta.Substring(1, 4), HEXA).ToString
+                ElseIf Integer.TryParse(Risposta.Substring(1, 4), Globalization.NumberStyles.AllowHexSpecifier, Nothing, ValoreTest) Then
+                    lblTestVal.Text = ValoreTest.ToString
                 End If
 
             End If
@@ -475,8 +484,8 @@ Exit3:
     End Sub
 
     ''' <summary>
-    ''' Returns the sum of character codes modulo 256 as two uppercase hex digits. Input of length 0
-    ''' or 1 returns "00".
+    ''' Returns the sum of character codes modulo 256 as two uppercase hex digits. Empty input
+    ''' returns "00".
     ''' </summary>
     Function CalcolaCheck(ByVal LineCheck As String) As String
 
@@ -485,7 +494,7 @@ Exit3:
         checksum = 0
         CalcolaCheck = String.Empty
 
-        If LineCheck.Length <= 1 Then
+        If LineCheck.Length < 1 Then
             Return "00"
         Else
             For i As Integer = 0 To LineCheck.Length - 1
@@ -572,7 +581,8 @@ Exit3:
             srOK = New StreamReader(fileOK, System.Text.Encoding.Default)
             srNO = New StreamReader(fileNO, System.Text.Encoding.Default)
 
-            ' Lines are compared only up to the end of the shorter file.
+            ' Lines are compared up to the end of the shorter file, and the files are equal only
+            ' when both end there.
             While Not srOK.EndOfStream AndAlso Not srNO.EndOfStream
                 LineOK = srOK.ReadLine
                 LineNO = srNO.ReadLine
@@ -580,7 +590,7 @@ Exit3:
                 If Not LineOK = LineNO Then FlgDiverso = True : MessageBox.Show("DIFFERENT ROW : " & vbNewLine & "Row = " & intNumLines.ToString & vbNewLine & "File 1 = " & LineOK & vbNewLine & "File 2 = " & LineNO, "DIFFERENT FILES", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End While
 
-            If Not FlgDiverso Then MessageBox.Show("FILES ARE EQUAL !!", "IDENTICAL FILE", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If Not FlgDiverso AndAlso srOK.EndOfStream AndAlso srNO.EndOfStream Then MessageBox.Show("FILES ARE EQUAL !!", "IDENTICAL FILE", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -73,6 +73,15 @@ Public Class ClientTests
         frm.btnSend.PerformClick()
         Assert.Equal(STX & "00d040001E999" & ETX, Leggi(peer))
 
+        ' The checksum is always two hex digits: complement below 16, sum 0, single character.
+        For Each invio In {"}}", "~~" & ChrW(4), "A"}
+            frm.txtInput.Text = invio
+            frm.btnSend.PerformClick()
+        Next
+        Assert.Equal(STX & "}}06" & ETX, Leggi(peer))
+        Assert.Equal(STX & "~~" & ChrW(4) & "00" & ETX, Leggi(peer))
+        Assert.Equal(STX & "ABF" & ETX, Leggi(peer))
+
         Scrivi(peer, STX & "OK" & ETX)
         Assert.True(Attendi(Function() frm.lblRisposta.Text = STX & "OK" & ETX))
         Assert.True(Attendi(Function() IsNumeric(frm.txtTimeSing.Text)))
@@ -88,6 +97,13 @@ Public Class ClientTests
         Assert.Equal(STX & "00d040001E9" & ETX, frame)
         Scrivi(peer, frame)
         Assert.True(Attendi(Function() frm.lblOK.Text = "OK : 1"))
+        Assert.True(Attendi(Function() frm.lblTestVal.Text = "208"))
+
+        ' An answer that is not hex after the first character still counts and keeps the value.
+        Leggi(peer)
+        Scrivi(peer, STX & "HELLO" & ETX)
+        Assert.True(Attendi(Function() frm.lblOK.Text = "OK : 2" AndAlso frm.lblRispostaCiclo.Text = STX & "HELLO" & ETX))
+        Assert.Equal("208", frm.lblTestVal.Text)
 
         frm.btnCiclo.PerformClick()
         Assert.True(Attendi(Function() frm.btnConnetti.Enabled AndAlso Not frm.ThreadTx.IsAlive))
@@ -136,7 +152,7 @@ Public Class ClientTests
         Dim frm = Apri(Of frmClient)()
         Assert.Equal("E9", frm.CalcolaCheck("00d040001"))
         Assert.Equal("02", frm.CalcolaCheck("~~" & ChrW(6)))
-        Assert.Equal("00", frm.CalcolaCheck("A"))
+        Assert.Equal("41", frm.CalcolaCheck("A"))
         Assert.Equal("00", frm.CalcolaCheck(String.Empty))
     End Sub
 
