@@ -64,7 +64,7 @@ Public Class frmServer
         If Client.Available > 0 Then
             Dim buffer(Client.Available - 1) As Byte
             NetStream.Read(buffer, 0, buffer.Length)
-            lblRicevuto.Text += Encoding.UTF7.GetString(buffer)
+            lblRicevuto.Text += Encoding.UTF8.GetString(buffer)
             ' The same bytes go back, so a frame sent with ETX gets an answer holding ETX.
             NetStream.Write(buffer, 0, buffer.Length)
         End If
