@@ -30,7 +30,7 @@ Public Class frmClient
     ''' <summary>
     ''' KeyPreview lets the form see F1 to F5 first. Keys with Alt, Ctrl or Shift are ignored.
     ''' </summary>
-    Private Sub frmSocket_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmClient_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 
         If e.Alt = True Then Exit Sub
         If e.Control = True Then Exit Sub
@@ -53,7 +53,7 @@ Public Class frmClient
     End Sub
 
 
-    Private Sub frmSocket_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmClient_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         FlgGO = False
 
@@ -144,7 +144,7 @@ Public Class frmClient
 
     End Sub
 
-    Private Sub txtTimerCiclo_TextChanged(sender As Object, e As EventArgs) Handles txtInput.TextChanged, txtIpAddr1.TextChanged, txtPort.TextChanged, txtDataCiclo.TextChanged, txtTimerCiclo.TextChanged, txtIpAddr3.TextChanged, txtIpAddr2.TextChanged, txtIpAddr4.TextChanged, txtName.TextChanged
+    Private Sub txt_TextChanged(sender As Object, e As EventArgs) Handles txtInput.TextChanged, txtIpAddr1.TextChanged, txtPort.TextChanged, txtDataCiclo.TextChanged, txtTimerCiclo.TextChanged, txtIpAddr3.TextChanged, txtIpAddr2.TextChanged, txtIpAddr4.TextChanged, txtName.TextChanged
         Dim txtcall As TextBox = sender
 
         ' Load clears FlgGO while it restores settings, so filling the boxes does not save each
