@@ -21,7 +21,7 @@ Public Class frmClient
     Const STX As Byte = 2
     Const ETX As Byte = 3
     ''' <summary>
-    ''' Radix for Convert.ToInt32 on hex text.
+    ''' Radix of hex text for Convert.ToInt32 and Convert.ToString.
     ''' </summary>
     Const HEXA As Byte = 16
 
@@ -301,9 +301,8 @@ Public Class frmClient
             If lblRisposta.Text.Contains(Convert.ToChar(ETX)) Then
                 If FlgTimeRisp Then
                     Dim MyClock As DateTime = Now
-                    ' A tick is 100 ns, so dividing by 10000 gives ms. For example, 2,500,000
-                    ' ticks is 250 ms.
-                    TimeRisp = ((MyClock.Ticks - TimeRispIni) / 10000)
+                    ' A tick is 100 ns. For example, 2,500,000 ticks is 250 ms.
+                    TimeRisp = ((MyClock.Ticks - TimeRispIni) / TimeSpan.TicksPerMillisecond)
                     txtTimeSing.Text = TimeRisp.ToString
                     FlgTimeRisp = False
                 End If
@@ -419,7 +418,7 @@ Public Class frmClient
                 End If
                 NumOK += 1
                 Dim MyClock As DateTime = Now
-                TimeRisp = ((MyClock.Ticks - TimeRispIni) / 10000)
+                TimeRisp = ((MyClock.Ticks - TimeRispIni) / TimeSpan.TicksPerMillisecond)
                 ' The polling thread sets this flag and TimerCiclo_Tick shows the time and clears
                 ' it. TimeRisp = -1 marks a failed poll.
                 FlgTimeRisp = True
@@ -503,7 +502,7 @@ Exit3:
             Next
             checksum = checksum Mod 256
 
-            CalcolaCheck = Convert.ToString(checksum, 16)
+            CalcolaCheck = Convert.ToString(checksum, HEXA)
             CalcolaCheck = CalcolaCheck.PadLeft(2, "0")
             CalcolaCheck = CalcolaCheck.ToUpper
 
@@ -544,7 +543,7 @@ Exit3:
 
                 MyClock = Now
 
-            Loop While ((MyClock.Ticks - TimeAttesaIni) < (TimeOutAttesa * 10000)) AndAlso Not AttesaStringaRemoto.Contains(CheckRisp)
+            Loop While ((MyClock.Ticks - TimeAttesaIni) < (TimeOutAttesa * TimeSpan.TicksPerMillisecond)) AndAlso Not AttesaStringaRemoto.Contains(CheckRisp)
 
         Catch ex As Exception
             If FlgMessage Then AttesaStringaRemoto = ex.Message
