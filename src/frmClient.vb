@@ -300,9 +300,8 @@ Public Class frmClient
             ' because FlgTimeRisp is then cleared.
             If lblRisposta.Text.Contains(Convert.ToChar(ETX)) Then
                 If FlgTimeRisp Then
-                    Dim MyClock As DateTime = Now
                     ' A tick is 100 ns. For example, 2,500,000 ticks is 250 ms.
-                    TimeRisp = ((MyClock.Ticks - TimeRispIni) / TimeSpan.TicksPerMillisecond)
+                    TimeRisp = (Now.Ticks - TimeRispIni) / TimeSpan.TicksPerMillisecond
                     txtTimeSing.Text = TimeRisp.ToString
                     FlgTimeRisp = False
                 End If
@@ -376,9 +375,6 @@ Public Class frmClient
                 Dim InvioCiclo As String = String.Empty
                 Dim sendPollCiclo As [Byte]()
 
-                InvioCiclo = String.Empty
-
-
                 ' "99999" sends a fixed frame with no computed checksum.
                 If txtDataCiclo.Text = "99999" Then
                     InvioCiclo = "0100READ23"
@@ -417,8 +413,7 @@ Public Class frmClient
                     GoTo NO
                 End If
                 NumOK += 1
-                Dim MyClock As DateTime = Now
-                TimeRisp = ((MyClock.Ticks - TimeRispIni) / TimeSpan.TicksPerMillisecond)
+                TimeRisp = (Now.Ticks - TimeRispIni) / TimeSpan.TicksPerMillisecond
                 ' The polling thread sets this flag and TimerCiclo_Tick shows the time and clears
                 ' it. TimeRisp = -1 marks a failed poll.
                 FlgTimeRisp = True
@@ -488,27 +483,18 @@ Exit3:
     ''' </summary>
     Function CalcolaCheck(ByVal LineCheck As String) As String
 
-        Dim temp, checksum As Integer
-        temp = 0
-        checksum = 0
-        CalcolaCheck = String.Empty
+        Dim checksum As Integer
 
         If LineCheck.Length < 1 Then
             Return "00"
         Else
             For i As Integer = 0 To LineCheck.Length - 1
-                temp = Asc(LineCheck.Substring(i, 1))
-                checksum += temp
+                checksum += Asc(LineCheck.Substring(i, 1))
             Next
             checksum = checksum Mod 256
 
-            CalcolaCheck = Convert.ToString(checksum, HEXA)
-            CalcolaCheck = CalcolaCheck.PadLeft(2, "0")
-            CalcolaCheck = CalcolaCheck.ToUpper
-
-            Return CalcolaCheck
+            Return Convert.ToString(checksum, HEXA).PadLeft(2, "0").ToUpper
         End If
-        Return "00"
 
     End Function
 
@@ -520,8 +506,7 @@ Exit3:
         Dim TimeAttesaIni As Long
         AttesaStringaRemoto = String.Empty
         Dim C As Integer
-        Dim MyClock As DateTime = Now
-        TimeAttesaIni = MyClock.Ticks
+        TimeAttesaIni = Now.Ticks
         NetStream.ReadTimeout = 10000
         Try
 
@@ -541,9 +526,7 @@ Exit3:
                     Throw New ApplicationException("STOP")
                 End If
 
-                MyClock = Now
-
-            Loop While ((MyClock.Ticks - TimeAttesaIni) < (TimeOutAttesa * TimeSpan.TicksPerMillisecond)) AndAlso Not AttesaStringaRemoto.Contains(CheckRisp)
+            Loop While ((Now.Ticks - TimeAttesaIni) < (TimeOutAttesa * TimeSpan.TicksPerMillisecond)) AndAlso Not AttesaStringaRemoto.Contains(CheckRisp)
 
         Catch ex As Exception
             If FlgMessage Then AttesaStringaRemoto = ex.Message
