@@ -430,8 +430,6 @@ GOOD:
                 Thread.Sleep(Ritardo)
             End While
 
-Exit3:
-
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
