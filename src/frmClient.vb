@@ -253,16 +253,16 @@ Public Class frmClient
         If Not Client.Connected Then Exit Sub
 
         Dim LineCheck As String = txtInput.Text
-        Dim Checksum As Integer
+        Dim Checksum As String
 
         ' CalcolaCheck returns the byte sum modulo 256 as hex, and this takes its complement to
         ' 256, as two hex digits. For "AB" the sum is 65+66=131, which gives "83", and 256-131=125
         ' is sent as "7D". A sum of 0 modulo 256 is sent as "00".
-        Checksum = (256 - Convert.ToInt32(CalcolaCheck(LineCheck), HEXA)) Mod 256
+        Checksum = Hex((256 - Convert.ToInt32(CalcolaCheck(LineCheck), HEXA)) Mod 256).PadLeft(2, "0")
 
-        lblCmd.Text = Chr(STX) & LineCheck & Hex(Checksum).PadLeft(2, "0") & Chr(ETX)
+        lblCmd.Text = Chr(STX) & LineCheck & Checksum & Chr(ETX)
 
-        Dim sendBytes As [Byte]() = Encoding.UTF8.GetBytes(Chr(STX) & LineCheck & Hex(Checksum).PadLeft(2, "0") & Chr(ETX))
+        Dim sendBytes As [Byte]() = Encoding.UTF8.GetBytes(Chr(STX) & LineCheck & Checksum & Chr(ETX))
 
         lblRisposta.Text = String.Empty
         If Not Client Is Nothing Then
