@@ -483,16 +483,12 @@ GOOD:
 
         Dim checksum As Integer
 
-        If LineCheck.Length < 1 Then
-            Return "00"
-        Else
-            For i As Integer = 0 To LineCheck.Length - 1
-                checksum += Asc(LineCheck.Substring(i, 1))
-            Next
-            checksum = checksum Mod 256
+        For i As Integer = 0 To LineCheck.Length - 1
+            checksum += Asc(LineCheck.Substring(i, 1))
+        Next
+        checksum = checksum Mod 256
 
-            Return Convert.ToString(checksum, HEXA).PadLeft(2, "0").ToUpper
-        End If
+        Return Convert.ToString(checksum, HEXA).PadLeft(2, "0").ToUpper
 
     End Function
 
